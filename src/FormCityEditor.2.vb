@@ -1,0 +1,197 @@
+Partial Public Class FormCityEditor
+    Inherits System.Windows.Forms.Form
+
+#Region " Members "
+
+#End Region
+
+#Region " Custom Functions "
+
+    Private ReadOnly Property SelectionRectangle() As Rectangle
+        Get
+            Dim R As New Rectangle(SelectionTL.X, SelectionTL.Y, SelectionSize.Width, SelectionSize.Height)
+            Return R
+        End Get
+    End Property
+    Private ReadOnly Property FloatingRectangle() As Rectangle
+        Get
+            ' With no floating tiles the rectangle is empty, which keeps callers away from a
+            ' Nothing array.
+            If FloatingTiles Is Nothing Then Return New Rectangle(0, 0, 0, 0)
+            Dim R As New Rectangle(FloatingTL.X, FloatingTL.Y, FloatingTiles.GetLength(0), FloatingTiles.GetLength(1))
+            Return R
+        End Get
+    End Property
+
+
+    ''' <summary>
+    ''' Pixels map to tiles at 8 pixels per tile, less one tile for the border, so (20, 9) gives (1,
+    ''' 0). Results from -1 to 120 across and -1 to 99 down are let through; anything else comes
+    ''' back as (-10, -10).
+    ''' </summary>
+    Private Shared Function MouseToTile(ByVal mouseLoc As Point) As Point
+        Dim x As Integer = (mouseLoc.X \ 8) - 1
+        Dim y As Integer = (mouseLoc.Y \ 8) - 1
+
+        If x < -1 Or y < -1 Or x > 120 Or y > 99 Then Return New Point(-10, -10)
+
+        Return New Point(x, y)
+    End Function
+
+    ''' <summary>
+    ''' Both corners are inclusive, so (3, 5) and (1, 2) give X 1, Y 2, width 3, height 4.
+    ''' </summary>
+    Private Shared Function GetRect(ByVal p1 As Point, ByVal p2 As Point) As Rectangle
+        Dim result As New Rectangle(Math.Min(p1.X, p2.X), Math.Min(p1.Y, p2.Y), Math.Max(p1.X, p2.X) - Math.Min(p1.X, p2.X) + 1, Math.Max(p1.Y, p2.Y) - Math.Min(p1.Y, p2.Y) + 1)
+        Return result
+    End Function
+
+    Public Function GetEnumDescription(ByVal EnumConstant As [Enum]) As String
+
+        Dim objs() As ComponentModel.DescriptionAttribute = CType(EnumConstant.GetType().GetField(EnumConstant.ToString).GetCustomAttributes(GetType(ComponentModel.DescriptionAttribute), False), ComponentModel.DescriptionAttribute())
+        Return CType(IIf(objs.Length > 0, objs(0).Description, EnumConstant.ToString), String)
+
+    End Function
+
+
+    Private Sub CopySelection()
+        ' An empty selection leaves the clipboard as it is.
+        If SelectionSize.Width = 0 Or SelectionSize.Height = 0 Then Exit Sub
+        Dim Tmp(SelectionSize.Width - 1, SelectionSize.Height - 1) As TileType
+        For j As Integer = SelectionTL.Y To SelectionTL.Y + SelectionSize.Height - 1
+            For i As Integer = SelectionTL.X To SelectionTL.X + SelectionSize.Width - 1
+                ' The copy is indexed from the selection's top-left corner, so it can be pasted
+                ' anywhere.
+                Tmp(i - SelectionTL.X, j - SelectionTL.Y) = CurCity.Tiles(i, j)
+            Next
+        Next
+        FormSaveData.ClipboardTiles = DirectCast(Tmp.Clone, TileType(,))
+        ' Called after the clipboard is set, so Paste turns on straight away.
+        UpdateContextMenus()
+    End Sub
+
+    Private Sub ClearSelection()
+        If SelectionSize.Width = 0 Or SelectionSize.Height = 0 Then Exit Sub
+        For j As Integer = SelectionTL.Y To SelectionTL.Y + SelectionSize.Height - 1
+            For i As Integer = SelectionTL.X To SelectionTL.X + SelectionSize.Width - 1
+                CurCity.Tiles(i, j) = TileType.EmptyLand
+            Next
+        Next
+        ' UpdatePreview also reruns the size check, so clearing can turn OK back on.
+        UpdatePreview()
+        UpdateStatusBar()
+        PropertyGridMain.Refresh()
+        Flag_HasUnsavedChanges = True
+    End Sub
+
+    Private Sub SetTool(ByVal typ As ToolType)
+        CurTool = typ
+        ' Flag_AutoUpdate stays True only while the tool labels are recoloured.
+        Flag_AutoUpdate = True
+        Me.SuspendLayout()
+        ' Exactly one tool label ends up highlighted, the one for the chosen tool.
+        Select Case typ
+            Case ToolType.Selection
+                LabelSelectionTool.BackColor = Color.SkyBlue
+                LabelBrushTool.BackColor = SystemColors.Control
+                LabelLineTool.BackColor = SystemColors.Control
+                LabelClearTool.BackColor = SystemColors.Control
+            Case ToolType.Brush
+                LabelSelectionTool.BackColor = SystemColors.Control
+                LabelBrushTool.BackColor = Color.SkyBlue
+                LabelLineTool.BackColor = SystemColors.Control
+                LabelClearTool.BackColor = SystemColors.Control
+            Case ToolType.Line
+                LabelSelectionTool.BackColor = SystemColors.Control
+                LabelBrushTool.BackColor = SystemColors.Control
+                LabelLineTool.BackColor = Color.SkyBlue
+                LabelClearTool.BackColor = SystemColors.Control
+            Case ToolType.Clear
+                LabelSelectionTool.BackColor = SystemColors.Control
+                LabelBrushTool.BackColor = SystemColors.Control
+                LabelLineTool.BackColor = SystemColors.Control
+                LabelClearTool.BackColor = Color.SkyBlue
+        End Select
+        Me.ResumeLayout()
+        Flag_AutoUpdate = False
+        UpdateStatusMessage()
+    End Sub
+
+    Private Sub CommitDrawPoints(ByVal typ As ToolType)
+        Select Case typ
+            Case ToolType.Brush, ToolType.Line
+                For i As Integer = 0 To DrawPoints.Count - 1
+                    ' A negative PaletteTileIdx on a palette of more than one tile stamps the
+                    ' whole palette as a square block whose top-left corner is the drawn point.
+                    If CurPalette.Length > 1 And PaletteTileIdx < 0 Then
+                        ' The palette is read as a square, row by row: 9 tiles give a 3 by 3
+                        ' block, and row 1, column 2 takes CurPalette(5).
+                        Dim dim1 As Integer = CInt(Math.Sqrt(CurPalette.Length))
+                        For j As Integer = 0 To dim1 - 1
+                            For k As Integer = 0 To dim1 - 1
+                                CurCity.Tiles(DrawPoints(i).X + k, DrawPoints(i).Y + j) = CurPalette((j * dim1) + k)
+                            Next
+                        Next
+                    Else
+                        ' A negative index on a single-tile palette falls back to element 0.
+                        CurCity.Tiles(DrawPoints(i).X, DrawPoints(i).Y) = CurPalette(Math.Max(0, PaletteTileIdx))
+                    End If
+                Next
+            ' The Clear tool ignores the palette and writes EmptyLand at each point.
+            Case ToolType.Clear
+                For i As Integer = 0 To DrawPoints.Count - 1
+                    CurCity.Tiles(DrawPoints(i).X, DrawPoints(i).Y) = TileType.EmptyLand
+                Next
+        End Select
+        ' Any commit, whichever tool, redraws the preview, rechecks the packed size and marks the
+        ' city as changed.
+        UpdatePreview()
+        UpdateStatusBar()
+        PropertyGridMain.Refresh()
+        Flag_HasUnsavedChanges = True
+    End Sub
+
+    Private Sub UpdateContextMenus()
+        CutToolStripMenuItem.Enabled = SelectionSize.Width > 0 And SelectionSize.Height > 0
+        CopyToolStripMenuItem.Enabled = SelectionSize.Width > 0 And SelectionSize.Height > 0
+        PasteToolStripMenuItem.Enabled = FormSaveData.ClipboardTiles IsNot Nothing
+        ClearToolStripMenuItem.Enabled = SelectionSize.Width > 0 And SelectionSize.Height > 0
+        ' Select All is enabled only while both sides are below the full 120 by 100 map.
+        SelectAllToolStripMenuItem.Enabled = SelectionSize.Width < 120 And SelectionSize.Height < 100
+        DeselectToolStripMenuItem.Enabled = SelectionSize.Width > 0 And SelectionSize.Height > 0
+    End Sub
+
+    Private Sub UpdatePreview()
+        ' Until Flag_OpenDone is set, only the map image is redrawn, with no wait form and no size
+        ' check.
+        If Flag_OpenDone Then
+            Me.SuspendLayout()
+            Dim FPW As New FormPleaseWait
+            FPW.Location = Me.Location + New Point(279, 382)
+            FPW.Show()
+            ' Lets the wait form paint before the map image is built.
+            Application.DoEvents()
+            'Map
+            PBoxMap.BackgroundImage = CType(IIf(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles).Clone, Components.GetSnesMapImage(CurCity.Tiles).Clone), Drawing.Image)
+            PBoxMap.Refresh()
+            FPW.Close()
+            Me.ResumeLayout()
+
+            'Check tile length
+            If Components.PackTileData(CurCity.Tiles).Count > 6656 Then
+                Flag_CityTooLarge = True
+                ButtonOK.Enabled = False
+            Else
+                Flag_CityTooLarge = False
+                ButtonOK.Enabled = True
+            End If
+        Else
+            'Map
+            PBoxMap.BackgroundImage = CType(IIf(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles).Clone, Components.GetSnesMapImage(CurCity.Tiles).Clone), Drawing.Image)
+            PBoxMap.Refresh()
+        End If
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,94 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormIsoMap
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormIsoMap))
+        Me.MenuStripMain = New System.Windows.Forms.MenuStrip
+        Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PanelMap = New System.Windows.Forms.Panel
+        Me.PBoxMap = New System.Windows.Forms.PictureBox
+        Me.MenuStripMain.SuspendLayout()
+        Me.PanelMap.SuspendLayout()
+        CType(Me.PBoxMap, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MenuStripMain
+        '
+        Me.MenuStripMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveAsToolStripMenuItem})
+        Me.MenuStripMain.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStripMain.Name = "MenuStripMain"
+        Me.MenuStripMain.Size = New System.Drawing.Size(966, 24)
+        Me.MenuStripMain.TabIndex = 0
+        '
+        'SaveAsToolStripMenuItem
+        '
+        Me.SaveAsToolStripMenuItem.Name = "SaveAsToolStripMenuItem"
+        Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(68, 20)
+        Me.SaveAsToolStripMenuItem.Text = "Save &As..."
+        '
+        'PanelMap
+        '
+        Me.PanelMap.AutoScroll = True
+        Me.PanelMap.Controls.Add(Me.PBoxMap)
+        Me.PanelMap.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelMap.Location = New System.Drawing.Point(0, 24)
+        Me.PanelMap.Name = "PanelMap"
+        Me.PanelMap.Size = New System.Drawing.Size(966, 806)
+        Me.PanelMap.TabIndex = 1
+        '
+        'PBoxMap
+        '
+        Me.PBoxMap.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.PBoxMap.Location = New System.Drawing.Point(0, 0)
+        Me.PBoxMap.Name = "PBoxMap"
+        Me.PBoxMap.Size = New System.Drawing.Size(3536, 2080)
+        Me.PBoxMap.TabIndex = 0
+        Me.PBoxMap.TabStop = False
+        '
+        'FormIsoMap
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.Black
+        Me.ClientSize = New System.Drawing.Size(966, 830)
+        Me.Controls.Add(Me.PanelMap)
+        Me.Controls.Add(Me.MenuStripMain)
+        Me.DoubleBuffered = True
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MenuStripMain
+        Me.MinimizeBox = False
+        Me.MinimumSize = New System.Drawing.Size(640, 480)
+        Me.Name = "FormIsoMap"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "FormIsoMap"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.MenuStripMain.ResumeLayout(False)
+        Me.MenuStripMain.PerformLayout()
+        Me.PanelMap.ResumeLayout(False)
+        CType(Me.PBoxMap, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents MenuStripMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelMap As System.Windows.Forms.Panel
+    Friend WithEvents PBoxMap As System.Windows.Forms.PictureBox
+End Class
