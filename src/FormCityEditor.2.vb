@@ -84,6 +84,114 @@ Partial Public Class FormCityEditor
         Flag_HasUnsavedChanges = True
     End Sub
 
+    Private Sub CutSelection()
+        CopySelection()
+        ClearSelection()
+    End Sub
+
+    Private Sub PasteIntoMap()
+        If FormSaveData.ClipboardTiles Is Nothing Then Exit Sub
+        If FloatingTiles IsNot Nothing Then CommitFloatingTiles()
+        FloatingTiles = DirectCast(FormSaveData.ClipboardTiles.Clone, TileType(,))
+        ' The paste floats at the selection's corner, or else at the camera's, inside the map.
+        If SelectionSize.Width > 0 And SelectionSize.Height > 0 Then
+            FloatingTL = SelectionTL
+        Else
+            FloatingTL = PinToMap(New Point(CurCity.CameraTopLeft_X, CurCity.CameraTopLeft_Y), 1)
+        End If
+        Deselect()
+    End Sub
+
+    Private Sub CommitFloatingTiles()
+        For y As Integer = 0 To FloatingTiles.GetLength(1) - 1
+            For x As Integer = 0 To FloatingTiles.GetLength(0) - 1
+                ' Tiles that hang off the map are dropped.
+                If FloatingTL.X + x < 120 And FloatingTL.Y + y < 100 Then
+                    CurCity.Tiles(FloatingTL.X + x, FloatingTL.Y + y) = FloatingTiles(x, y)
+                End If
+            Next
+        Next
+        FloatingTiles = Nothing
+        Flag_IsMovingFloater = False
+        UpdatePreview()
+        UpdateStatusBar()
+        UpdateContextMenus()
+        PropertyGridMain.Refresh()
+        Flag_HasUnsavedChanges = True
+    End Sub
+
+    Private Sub CancelPaste()
+        FloatingTiles = Nothing
+        Flag_IsMovingFloater = False
+        UpdateStatusBar()
+        UpdateContextMenus()
+        PBoxMap.Refresh()
+    End Sub
+
+    Private Sub SelectAll()
+        SelectionTL = New Point(0, 0)
+        SelectionSize = New Size(120, 100)
+        UpdateStatusBar()
+        UpdateContextMenus()
+        PBoxMap.Refresh()
+    End Sub
+
+    Private Sub Deselect()
+        ' A top-left off the map reads as "(No selection)" in the status bar.
+        SelectionTL = New Point(-10, -10)
+        SelectionSize = New Size(0, 0)
+        UpdateStatusBar()
+        UpdateContextMenus()
+        PBoxMap.Refresh()
+    End Sub
+
+    Private Sub Nudge(ByVal dx As Integer, ByVal dy As Integer)
+        If FloatingTiles IsNot Nothing Then
+            FloatingTL = PinToMap(New Point(FloatingTL.X + dx, FloatingTL.Y + dy), 1)
+        ElseIf SelectionSize.Width > 0 And SelectionSize.Height > 0 Then
+            SelectionTL = New Point(Math.Min(Math.Max(SelectionTL.X + dx, 0), 120 - SelectionSize.Width), Math.Min(Math.Max(SelectionTL.Y + dy, 0), 100 - SelectionSize.Height))
+        End If
+        UpdateStatusBar()
+        UpdateContextMenus()
+        PBoxMap.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps a block of side × side tiles with its corner at p inside the 120x100 map.
+    ''' </summary>
+    Private Shared Function PinToMap(ByVal p As Point, ByVal side As Integer) As Point
+        Return New Point(Math.Min(Math.Max(p.X, 0), 120 - side), Math.Min(Math.Max(p.Y, 0), 100 - side))
+    End Function
+
+    ''' <summary>
+    ''' The side of what one draw point writes: the whole palette when no single tile is chosen.
+    ''' </summary>
+    Private ReadOnly Property StampSide() As Integer
+        Get
+            If CurTool <> ToolType.Clear And CurPalette.Length > 1 And PaletteTileIdx < 0 Then Return CInt(Math.Sqrt(CurPalette.Length))
+            Return 1
+        End Get
+    End Property
+
+    Private Sub AddDrawPoint(ByVal tile As Point)
+        Dim p As Point = PinToMap(tile, StampSide)
+        If Not DrawPoints.Contains(p) Then DrawPoints.Add(p)
+    End Sub
+
+    ''' <summary>
+    ''' The tiles of a straight line from p1 to p2, one for each step along the longer axis.
+    ''' </summary>
+    Private Function GetLinePoints(ByVal p1 As Point, ByVal p2 As Point) As List(Of Point)
+        Dim result As New List(Of Point)
+        Dim steps As Integer = Math.Max(Math.Abs(p2.X - p1.X), Math.Abs(p2.Y - p1.Y))
+        For i As Integer = 0 To steps
+            Dim t As Double = If(steps = 0, 0, i / steps)
+            Dim p As Point = PinToMap(New Point(CInt(Math.Round(p1.X + (p2.X - p1.X) * t)), CInt(Math.Round(p1.Y + (p2.Y - p1.Y) * t))), StampSide)
+            If Not result.Contains(p) Then result.Add(p)
+        Next
+        Return result
+    End Function
+
     Private Sub SetTool(ByVal typ As ToolType)
         CurTool = typ
         ' Flag_AutoUpdate stays True only while the tool labels are recoloured.
@@ -174,7 +282,9 @@ Partial Public Class FormCityEditor
             'Map
             PBoxMap.BackgroundImage = CType(IIf(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles).Clone, Components.GetSnesMapImage(CurCity.Tiles).Clone), Drawing.Image)
             PBoxMap.Refresh()
-            FPW.Close()
+            ' Disposed rather than closed: on Mono, a Close sent while this modal editor is the
+            ' active form is ignored.
+            FPW.Dispose()
             Me.ResumeLayout()
 
             'Check tile length

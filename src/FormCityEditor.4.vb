@@ -78,7 +78,7 @@ Partial Public Class FormCityEditor
 		End Select
 	End Sub
 
-	Private Sub FormCityEditor_Load(sender As System.Object, e As System.EventArgs)
+	Private Sub FormCityEditor_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 		UpdatePreview()
 		' Flag_AutoUpdate makes PropertyGridMain_PropertyValueChanged return at once, so no change
 		' event raised while the grid is bound marks the city unsaved or commits a pending paste.
@@ -93,12 +93,12 @@ Partial Public Class FormCityEditor
 		UpdateStatusBar()
 		UpdateContextMenus()
 	End Sub
-	Private Sub FormCityEditor_Shown(sender As Object, e As EventArgs)
+	Private Sub FormCityEditor_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 		' Flag_OpenDone only becomes true once the form has been shown, after Load has finished.
 		Flag_OpenDone = True
 		My.Computer.Audio.Play(My.Resources.sTransit, AudioPlayMode.Background)
 	End Sub
-	Private Sub FormCityEditor_KeyDown(sender As Object, e As KeyEventArgs)
+	Private Sub FormCityEditor_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 		'These aren't exactly unnecessary when you think about these shortcuts being available anyway under the menu items...
 		'...but they need to work even when the tools are selected, since in some cases they're the same as Photoshop tools.
 		If e.Modifiers = Keys.Control AndAlso e.KeyCode = Keys.X Then
@@ -128,7 +128,7 @@ Partial Public Class FormCityEditor
 			If SelectionRectangle.Width > 0 Or FloatingTiles IsNot Nothing Then Nudge(0, 1)
 		End If
 	End Sub
-	Private Sub FormCityEditor_FormClosing(sender As Object, e As FormClosingEventArgs)
+	Private Sub FormCityEditor_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 		' The prompt appears only when closing was not already confirmed and there are unsaved
 		' changes. Cancel keeps the form open.
 		If Flag_CloseConfirmed = False AndAlso Flag_HasUnsavedChanges Then
@@ -248,12 +248,102 @@ Partial Public Class FormCityEditor
 						Case 9
 							e.Graphics.DrawImage(My.Resources.cursor_3x3, (Math.Min(CursorLoc.X, 117) + 1) * 8 - 3, (Math.Min(CursorLoc.Y, 97) + 1) * 8 - 3, 15 * 2, 15 * 2)
 						Case 16
-							e.Graphics.DrawImage(My.Resources.cursor_4x4, Math.Min(CursorLoc.X, 117) * 8 - 3, (Math.Min(CursorLoc.Y, 96) + 1) * 8 - 3, 19 * 2, 19 * 2)
+							e.Graphics.DrawImage(My.Resources.cursor_4x4, (Math.Min(CursorLoc.X, 116) + 1) * 8 - 3, (Math.Min(CursorLoc.Y, 96) + 1) * 8 - 3, 19 * 2, 19 * 2)
 						Case 36
 							e.Graphics.DrawImage(My.Resources.cursor_6x6, (Math.Min(CursorLoc.X, 114) + 1) * 8 - 3, (Math.Min(CursorLoc.Y, 94) + 1) * 8 - 3, 27 * 2, 27 * 2)
 					End Select
 			End Select
 		End If
+	End Sub
+
+	'#### Map ####
+	Private Sub PBoxMap_MouseDown(sender As Object, e As MouseEventArgs) Handles PBoxMap.MouseDown
+		If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
+		Dim tile As Point = MouseToTile(e.Location)
+		If tile = New Point(-10, -10) Then Exit Sub
+		CursorLoc = tile
+		' A press inside a floating paste drags it; a press anywhere else lays it down first.
+		If FloatingTiles IsNot Nothing Then
+			If FloatingRectangle.Contains(tile) Then
+				Flag_IsMovingFloater = True
+				FloatingMoveOffset = New Point(tile.X - FloatingTL.X, tile.Y - FloatingTL.Y)
+				Exit Sub
+			End If
+			CommitFloatingTiles()
+		End If
+		Select Case CurTool
+			Case ToolType.Selection
+				If SelectionRectangle.Contains(tile) Then
+					Flag_IsMovingSelection = True
+					SelectionMoveOffset = New Point(tile.X - SelectionTL.X, tile.Y - SelectionTL.Y)
+				Else
+					Flag_IsDrawingSelection = True
+					SelectionAnchor = PinToMap(tile, 1)
+					SelectionEnd = SelectionAnchor
+					SelectionTL = SelectionAnchor
+					SelectionSize = New Size(1, 1)
+				End If
+			Case ToolType.Brush
+				Flag_IsDrawingPencil = True
+				AddDrawPoint(tile)
+			Case ToolType.Line
+				Flag_IsDrawingLine = True
+				LineAnchor = PinToMap(tile, 1)
+				LineEnd = LineAnchor
+				DrawPoints = GetLinePoints(LineAnchor, LineEnd)
+			Case ToolType.Clear
+				Flag_IsDrawingEraser = True
+				AddDrawPoint(tile)
+		End Select
+		UpdateStatusBar()
+		UpdateContextMenus()
+		PBoxMap.Refresh()
+	End Sub
+	Private Sub PBoxMap_MouseMove(sender As Object, e As MouseEventArgs) Handles PBoxMap.MouseMove
+		Dim tile As Point = MouseToTile(e.Location)
+		CursorLoc = tile
+		If tile <> New Point(-10, -10) Then
+			If Flag_IsMovingFloater Then
+				FloatingTL = PinToMap(New Point(tile.X - FloatingMoveOffset.X, tile.Y - FloatingMoveOffset.Y), 1)
+			ElseIf Flag_IsMovingSelection Then
+				SelectionTL = New Point(Math.Min(Math.Max(tile.X - SelectionMoveOffset.X, 0), 120 - SelectionSize.Width), Math.Min(Math.Max(tile.Y - SelectionMoveOffset.Y, 0), 100 - SelectionSize.Height))
+			ElseIf Flag_IsDrawingSelection Then
+				SelectionEnd = PinToMap(tile, 1)
+				Dim rect As Rectangle = GetRect(SelectionAnchor, SelectionEnd)
+				SelectionTL = rect.Location
+				SelectionSize = rect.Size
+			ElseIf Flag_IsDrawingPencil Or Flag_IsDrawingEraser Then
+				AddDrawPoint(tile)
+			ElseIf Flag_IsDrawingLine Then
+				LineEnd = PinToMap(tile, 1)
+				DrawPoints = GetLinePoints(LineAnchor, LineEnd)
+			End If
+		End If
+		UpdateStatusBar()
+		PBoxMap.Refresh()
+	End Sub
+	Private Sub PBoxMap_MouseUp(sender As Object, e As MouseEventArgs) Handles PBoxMap.MouseUp
+		If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
+		If DrawPoints.Count > 0 Then
+			If Flag_IsDrawingPencil Then CommitDrawPoints(ToolType.Brush)
+			If Flag_IsDrawingLine Then CommitDrawPoints(ToolType.Line)
+			If Flag_IsDrawingEraser Then CommitDrawPoints(ToolType.Clear)
+		End If
+		DrawPoints.Clear()
+		Flag_IsDrawingSelection = False
+		Flag_IsMovingSelection = False
+		Flag_IsDrawingPencil = False
+		Flag_IsDrawingLine = False
+		Flag_IsDrawingEraser = False
+		Flag_IsMovingFloater = False
+		UpdateStatusBar()
+		UpdateContextMenus()
+		PBoxMap.Refresh()
+	End Sub
+	Private Sub PBoxMap_MouseLeave(sender As Object, e As EventArgs) Handles PBoxMap.MouseLeave
+		CursorLoc = New Point(-10, -10)
+		UpdateStatusBar()
+		PBoxMap.Refresh()
 	End Sub
 
 	Private Sub PropertyGridMain_PropertyValueChanged(s As Object, e As System.Windows.Forms.PropertyValueChangedEventArgs) Handles PropertyGridMain.PropertyValueChanged
@@ -274,6 +364,25 @@ Partial Public Class FormCityEditor
 		LabelLineTool.BackColor = SystemColors.Control
 		LabelClearTool.BackColor = SystemColors.Control
 		' Switching tools commits any floating paste first. Palette clicks do the same.
+		If FloatingTiles IsNot Nothing Then CommitFloatingTiles()
+		UpdateStatusMessage()
+	End Sub
+
+	Private Sub LabelBrushTool_Click(sender As Object, e As EventArgs) Handles LabelBrushTool.Click
+		My.Computer.Audio.Play(My.Resources.sPick, AudioPlayMode.Background)
+		SetTool(ToolType.Brush)
+		If FloatingTiles IsNot Nothing Then CommitFloatingTiles()
+		UpdateStatusMessage()
+	End Sub
+	Private Sub LabelLineTool_Click(sender As Object, e As EventArgs) Handles LabelLineTool.Click
+		My.Computer.Audio.Play(My.Resources.sPick, AudioPlayMode.Background)
+		SetTool(ToolType.Line)
+		If FloatingTiles IsNot Nothing Then CommitFloatingTiles()
+		UpdateStatusMessage()
+	End Sub
+	Private Sub LabelClearTool_Click(sender As Object, e As EventArgs) Handles LabelClearTool.Click
+		My.Computer.Audio.Play(My.Resources.sPick, AudioPlayMode.Background)
+		SetTool(ToolType.Clear)
 		If FloatingTiles IsNot Nothing Then CommitFloatingTiles()
 		UpdateStatusMessage()
 	End Sub

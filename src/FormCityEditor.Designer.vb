@@ -6,7 +6,7 @@ Partial Class FormCityEditor
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
+        Me.designerComponents = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormCityEditor))
         Me.PanelRight = New System.Windows.Forms.Panel()
         Me.PropertyGridMain = New System.Windows.Forms.PropertyGrid()
@@ -40,7 +40,7 @@ Partial Class FormCityEditor
         Me.ButtonOK = New System.Windows.Forms.Button()
         Me.ButtonCancel = New System.Windows.Forms.Button()
         Me.StatusStripMain = New System.Windows.Forms.StatusStrip()
-        Me.ContextMenuStripMain = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ContextMenuStripMain = New System.Windows.Forms.ContextMenuStrip(Me.designerComponents)
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.PBoxMap = New System.Windows.Forms.PictureBox()
         Me.CursorToolStripStatusLabel = New System.Windows.Forms.ToolStripStatusLabel()

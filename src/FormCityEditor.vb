@@ -9,8 +9,8 @@ Partial Public Class FormCityEditor
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Managed components are released only when disposing is True; on the finalizer path they
         ' may already have been collected and are left alone.
-        If disposing AndAlso components IsNot Nothing Then
-            components.Dispose()
+        If disposing AndAlso designerComponents IsNot Nothing Then
+            designerComponents.Dispose()
         End If
         ' Base disposal runs on both paths and comes last, after the components this form owns are
         ' released.
@@ -18,7 +18,7 @@ Partial Public Class FormCityEditor
     End Sub
 
     'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
+    Private designerComponents As System.ComponentModel.IContainer
 
     Friend WithEvents LabelSelectedPaletteTile As System.Windows.Forms.Label
     Friend WithEvents PanelPalette2 As System.Windows.Forms.Panel
@@ -45,6 +45,18 @@ Partial Public Class FormCityEditor
     'City Stuff
     '---
     Public CurCity As City
+
+    Public Sub New(ByVal city As City)
+        InitializeComponent()
+        ' The editor works on a copy, so Cancel leaves the slot's city as it was.
+        CurCity = city.Clone
+        ' Opens with one tile of empty land, no toolbox palette, no selection and nothing drawn.
+        CurPalette = New Components.TileType() {Components.TileType.EmptyLand}
+        PaletteTileIdx = -1
+        SelectionTL = New Point(-10, -10)
+        CursorLoc = New Point(-10, -10)
+        DrawPoints = New List(Of Point)
+    End Sub
     '---
     'Window Stuff
     '---
@@ -52,18 +64,8 @@ Partial Public Class FormCityEditor
     '---
     'Tool Selecting
     '---
-    Enum ToolType As Integer
-        ''' <summary>
-        ''' The values are explicit so that the default value and any Integer conversion of a
-        ''' ToolType stay fixed if members are reordered.
-        ''' </summary>
-        TOOL_SELECTION = 0
-        TOOL_PENCIL = 1
-        TOOL_LINE = 2
-        TOOL_ERASER = 3
-    End Enum
     ''' <summary>
-    ''' CurTool starts as TOOL_SELECTION because an unassigned enum field holds 0, so renumbering
+    ''' CurTool starts as Selection because an unassigned enum field holds 0, so renumbering
     ''' the members changes the starting tool.
     ''' </summary>
     Dim CurTool As ToolType

@@ -402,22 +402,22 @@ Public Class FormMain
         If frm.IsEmptyMap = False Then
             ' Each listed scenario loads itself. Any other ScnID falls back to Freeland.
             Select Case frm.ScnID
-                Case SCURK.ScenarioType.SanFrancisco
-                    Result = City.FromScenario(SCURK.ScenarioType.SanFrancisco)
-                Case SCURK.ScenarioType.Bern
-                    Result = City.FromScenario(SCURK.ScenarioType.Bern)
-                Case SCURK.ScenarioType.Tokyo
-                    Result = City.FromScenario(SCURK.ScenarioType.Tokyo)
-                Case SCURK.ScenarioType.Detroit
-                    Result = City.FromScenario(SCURK.ScenarioType.Detroit)
-                Case SCURK.ScenarioType.Boston
-                    Result = City.FromScenario(SCURK.ScenarioType.Boston)
-                Case SCURK.ScenarioType.Rio
-                    Result = City.FromScenario(SCURK.ScenarioType.Rio)
-                Case SCURK.ScenarioType.LasVegas
-                    Result = City.FromScenario(SCURK.ScenarioType.LasVegas)
+                Case SCURK.Components.ScenarioType.SanFrancisco
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.SanFrancisco)
+                Case SCURK.Components.ScenarioType.Bern
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Bern)
+                Case SCURK.Components.ScenarioType.Tokyo
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Tokyo)
+                Case SCURK.Components.ScenarioType.Detroit
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Detroit)
+                Case SCURK.Components.ScenarioType.Boston
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Boston)
+                Case SCURK.Components.ScenarioType.Rio
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Rio)
+                Case SCURK.Components.ScenarioType.LasVegas
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.LasVegas)
                 Case Else
-                    Result = City.FromScenario(SCURK.ScenarioType.Freeland)
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Freeland)
             End Select
         Else
             ' An empty map comes from the embedded GZip resource s0, in the same byte layout that
@@ -774,22 +774,22 @@ Public Class FormMain
         'Get scenario
         If frm.IsEmptyMap = False Then
             Select Case frm.ScnID
-                Case SCURK.ScenarioType.SanFrancisco
-                    Result = City.FromScenario(SCURK.ScenarioType.SanFrancisco)
-                Case SCURK.ScenarioType.Bern
-                    Result = City.FromScenario(SCURK.ScenarioType.Bern)
-                Case SCURK.ScenarioType.Tokyo
-                    Result = City.FromScenario(SCURK.ScenarioType.Tokyo)
-                Case SCURK.ScenarioType.Detroit
-                    Result = City.FromScenario(SCURK.ScenarioType.Detroit)
-                Case SCURK.ScenarioType.Boston
-                    Result = City.FromScenario(SCURK.ScenarioType.Boston)
-                Case SCURK.ScenarioType.Rio
-                    Result = City.FromScenario(SCURK.ScenarioType.Rio)
-                Case SCURK.ScenarioType.LasVegas
-                    Result = City.FromScenario(SCURK.ScenarioType.LasVegas)
+                Case SCURK.Components.ScenarioType.SanFrancisco
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.SanFrancisco)
+                Case SCURK.Components.ScenarioType.Bern
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Bern)
+                Case SCURK.Components.ScenarioType.Tokyo
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Tokyo)
+                Case SCURK.Components.ScenarioType.Detroit
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Detroit)
+                Case SCURK.Components.ScenarioType.Boston
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Boston)
+                Case SCURK.Components.ScenarioType.Rio
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Rio)
+                Case SCURK.Components.ScenarioType.LasVegas
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.LasVegas)
                 Case Else
-                    Result = City.FromScenario(SCURK.ScenarioType.Freeland)
+                    Result = City.FromScenario(SCURK.Components.ScenarioType.Freeland)
             End Select
         Else
             Result = City.FromBytes(DecompressGZip(My.Resources.s0))

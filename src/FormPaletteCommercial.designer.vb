@@ -5,14 +5,14 @@ Partial Class FormPaletteCommercial
     'Form esbrina a Dispose per a netejar la llista de components.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then
-            components.Dispose()
+        If disposing AndAlso designerComponents IsNot Nothing Then
+            designerComponents.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
 
     'Requerit per a Windows Form Designer
-    Private components As System.ComponentModel.IContainer
+    Private designerComponents As System.ComponentModel.IContainer
 
     'Nota: el següent procediment és requerit per a Windows Form Designer
     'Es pot modificar usant Windows Form Designer.  

@@ -20,6 +20,11 @@ Public Class FormPaletteCommercial
     ''' </summary>
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     ''' <summary>
     ''' Load runs before the form is first displayed, so the window appears straight away at
     ''' StartLoc.

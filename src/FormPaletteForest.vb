@@ -15,6 +15,11 @@ Public Class FormPaletteForest
     ''' </summary>
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
 #Region " Event Handlers "
 
     Private Sub FormPaletteForest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

@@ -15,6 +15,11 @@ Public Class FormPaletteIndustrial
     ''' </summary>
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     Private Sub FormPaletteIndustrial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' StartLoc is read only here, once, so it must be set before the form is shown. Changing
         ' it later does not move the window. The position holds because the designer sets

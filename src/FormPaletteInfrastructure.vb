@@ -15,11 +15,16 @@ Public Class FormPaletteInfrastructure
     ''' </summary>
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     ''' <summary>
     ''' This copies the caller's StartLoc into Location. If StartLoc is never set, it is Point.Empty
     ''' and the form opens at the screen origin.
     ''' </summary>
-    Private Sub FormPaletteInfrastructure_Load(sender As Object, e As EventArgs)
+    Private Sub FormPaletteInfrastructure_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Location = Me.StartLoc
     End Sub
 

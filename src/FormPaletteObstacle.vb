@@ -12,6 +12,11 @@ Public Class FormPaletteObstacle
     Public PaletteTiles() As TileType
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     Private Sub FormPaletteObstacle_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' This works only because the designer sets StartPosition to Manual. Set StartLoc before
         ' Show, or the form opens at 0,0.

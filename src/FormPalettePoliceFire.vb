@@ -9,6 +9,11 @@ Public Class FormPalettePoliceFire
     Public PaletteTiles() As TileType
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     ''' <summary>
     ''' This relies on StartPosition being Manual in the designer, so StartLoc must be set before
     ''' Show.

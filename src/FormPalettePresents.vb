@@ -17,6 +17,11 @@ Public Class FormPalettePresents
     ''' </summary>
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     Private Sub FormPalettePresents_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Location = Me.StartLoc 'gotta wait til here to set it..
     End Sub

@@ -22,6 +22,11 @@ Public Class FormPaletteResidential
     ''' </summary>
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     Private Sub FormPaletteResidential_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This is applied in Load rather than in the constructor, so a StartLoc the caller sets
         ' after New is still honoured.

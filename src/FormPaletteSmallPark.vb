@@ -8,6 +8,11 @@ Public Class FormPaletteSmallPark
     Public PaletteTiles() As TileType
     Public StartLoc As Point    'location to pass to the form
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     Private Sub FormPaletteSmallPark_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Location = StartLoc
     End Sub

@@ -8,6 +8,11 @@ Public Class FormPaletteStadium
     Public PaletteTiles() As TileType
     Public StartLoc As Point    'location to pass to the form
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     Private Sub FormPaletteStadium_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' StartLoc must be set before Show; the Manual start position keeps this location.
         Me.Location = StartLoc

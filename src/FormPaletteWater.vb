@@ -12,6 +12,11 @@ Public Class FormPaletteWater
     ''' </summary>
     Public StartLoc As Point
 
+    Public Sub New(ByVal loc As Point)
+        InitializeComponent()
+        StartLoc = loc
+    End Sub
+
     Private Sub FormPaletteWater_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Location = StartLoc
     End Sub

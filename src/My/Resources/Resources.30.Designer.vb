@@ -2,8 +2,6 @@ Namespace My.Resources
 
     Partial Friend Module Resources
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
