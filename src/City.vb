@@ -1289,10 +1289,9 @@ Public Class City
             lstTileData.Add(oldTileInfo.Clone)
             x += 2
         Loop
-        ' The loop appends the entry it stops on, so the last entry read is dropped when its
-        ' BaseTile exceeds &H83B5. Whether it is dropped changes TileData.Count and with it the
-        ' post-map length computed below.
-        If lstTileData(lstTileData.Count - 1).BaseTile > &H83B5US Then lstTileData.RemoveAt(lstTileData.Count - 1)
+        ' The loop appends the entry it stops on, so the list ends with the terminator, as the
+        ' lists from PackTileData and GetNewTileData do. TileData.Count sets the post-map length
+        ' computed below.
 
         'get post data
         Dim lstPostMapData As New List(Of TileInfo)

@@ -100,7 +100,7 @@ Partial Public Class Components
                 Case 10 To 35
                     tempstr &= Chr(bytes(i) + 55)
                 Case 36
-                    tempstr &= ";"
+                    tempstr &= ","
                 Case 37
                     tempstr &= "."
                 Case 38

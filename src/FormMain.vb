@@ -357,6 +357,13 @@ Public Class FormMain
         ' CurSaveData and the path are cleared only when every child actually closed.
         CurFilePath = ""
 
+        'Update interface
+        CloseSaveDataToolStripMenuItem.Enabled = False
+        SaveSaveDataToolStripMenuItem.Enabled = False
+        SaveSaveDataAsToolStripMenuItem.Enabled = False
+        Slot1ToolStripMenuItem.Enabled = False
+        Slot2ToolStripMenuItem.Enabled = False
+
     End Sub
 
     'File>Exit

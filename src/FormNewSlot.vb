@@ -26,7 +26,7 @@ Public Class FormNewSlot
 		Dim allowedChars As New List(Of Char)
 		' Lower-case letters are missing on purpose, since the box upper-cases typed input before
 		' this check.
-		allowedChars.AddRange(New String("0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ,.\ ").ToCharArray)
+		allowedChars.AddRange(New String("0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ,.- ").ToCharArray)
 		Dim newtext As String = ""
 
 		For i As Integer = 0 To Me.TextBoxName.TextLength - 1

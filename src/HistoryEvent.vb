@@ -104,9 +104,9 @@ Public Class HistoryEvent
     End Function
 
     Public Function ToBytes() As Byte()
-        ' Summed as Int32 so the 32768 offset cannot overflow; a type of 1 becomes 32769, bytes 01
-        ' 80.
-        Dim typVal As Int32 = CShort(EventType) + 32768
+        ' The type is written as its 16-bit pattern, the signed value FromBytes reads back: Empty
+        ' (-1) becomes FF FF.
+        Dim typVal As Int32 = CShort(EventType) And &HFFFF
         Dim yrVal As Int32 = EventYear
         Dim mthVal As Int32 = EventMonth
 
