@@ -124,8 +124,9 @@ Partial Public Class Components
     End Function
     Friend Shared Function GetNewPostMapData() As List(Of TileInfo)
         Dim temp As New List(Of TileInfo)
-        ' This builds 5906 single empty tiles with no terminator entry.
-        For i As Integer = 0 To 5905
+        ' This builds 5905 single empty tiles with no terminator entry: with the 751 entries of
+        ' GetNewTileData they fill the 13312-byte tail, as GetPostMapData's limit in ToBytes does.
+        For i As Integer = 0 To 5904
             temp.Add(New TileInfo(TileType.EmptyLand, 1))
         Next i
         Return temp
