@@ -285,7 +285,8 @@ Partial Public Class Components
                 ' Cells covered by a building packed earlier are left out of the stream, which
                 ' matches how UnpackTileData skips queued cells.
                 If toSkip.Contains(New Point(i, j)) Then Continue For
-                If IsBuildingTLCorner(tileGrid(i, j)) Then
+                ' Only a corner with room for the whole 3x3 block is checked, as IsFullBldg requires.
+                If IsBuildingTLCorner(tileGrid(i, j)) AndAlso i <= 117 AndAlso j <= 97 Then
                     'added on 20091111:
                     If IsFullBldg(tileGrid, j * 120 + i) Then
                         ' Setting the high bit (adding 32768) marks a complete 3x3 building,

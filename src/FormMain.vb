@@ -56,13 +56,18 @@ Public Class FormMain
         'Abort if saving failed
         If MdiChildren.Length > 0 Then Exit Sub
 
+        'The current data closes with its window
+        CurSaveData = Nothing
+        CurFilePath = ""
+        DisableSaveDataMenus()
+
         'Let user pick file
         Dim FileDig As New OpenFileDialog
         FileDig.Title = "Open SaveData"
         FileDig.Filter = "SNES Save RAM Files|*.srm"
         If FileDig.ShowDialog = Windows.Forms.DialogResult.Cancel Then
-            ' A cancelled dialog plays the back sound and leaves the current data untouched, but
-            ' the children were already closed above.
+            ' A cancelled dialog plays the back sound; the current data was already closed with
+            ' its window above.
             My.Computer.Audio.Play(My.Resources.sBack, AudioPlayMode.Background)
             Exit Sub
         End If
@@ -103,7 +108,7 @@ Public Class FormMain
             Exit Sub
         End Try
 
-        ' The current data and path change only after both the read and the parse succeeded.
+        ' The new data and path are set only after both the read and the parse succeeded.
         CurSaveData = NewSaveData
         CurFilePath = FileDig.FileName
         Dim child2 As New FormSaveData(CurSaveData)
@@ -186,6 +191,16 @@ Public Class FormMain
             CType(MdiChildren(0), FormSaveData).PropertyGridMain.Refresh()
         End If
 
+    End Sub
+
+    'Update interface
+    Private Sub DisableSaveDataMenus()
+        ' With no SaveData open, nothing but New and Open is offered.
+        CloseSaveDataToolStripMenuItem.Enabled = False
+        SaveSaveDataToolStripMenuItem.Enabled = False
+        SaveSaveDataAsToolStripMenuItem.Enabled = False
+        Slot1ToolStripMenuItem.Enabled = False
+        Slot2ToolStripMenuItem.Enabled = False
     End Sub
 
     'Update interface
@@ -358,11 +373,7 @@ Public Class FormMain
         CurFilePath = ""
 
         'Update interface
-        CloseSaveDataToolStripMenuItem.Enabled = False
-        SaveSaveDataToolStripMenuItem.Enabled = False
-        SaveSaveDataAsToolStripMenuItem.Enabled = False
-        Slot1ToolStripMenuItem.Enabled = False
-        Slot2ToolStripMenuItem.Enabled = False
+        DisableSaveDataMenus()
 
     End Sub
 

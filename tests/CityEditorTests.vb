@@ -32,12 +32,15 @@ Public Class CityEditorTests
         Using main As FormMain = NewSaveData(sd)
             NewSlot(main, 1, "EDITED")
             Dim before As City = sd.Slot1City
+            Dim waitWindowsLeft As Integer = -1
             WhenShown(Of FormCityEditor)(Sub(ed)
                                              PickPalette(Of FormPaletteWater)(ed.LabelWater, Function(p) p.PBoxWaterAX)
                                              Drag(ed.PBoxMap, 5, 6, 7, 6)
+                                             waitWindowsLeft = Application.OpenForms.OfType(Of FormPleaseWait).Count
                                              ed.ButtonOK.PerformClick()
                                          End Sub)
             main.Slot1EditToolStripMenuItem.PerformClick()
+            Assert.Equal(0, waitWindowsLeft)
             Assert.NotSame(before, sd.Slot1City)
             Assert.Equal(TileType.Water_NoCoast_A, sd.Slot1City.Tiles(5, 6))
             Assert.Equal(TileType.Water_NoCoast_A, sd.Slot1City.Tiles(7, 6))
@@ -45,14 +48,16 @@ Public Class CityEditorTests
 
             Dim kept As City = sd.Slot1City
             Dim message As Func(Of String) = Nothing
+            Dim cleared As TileType
             WhenShown(Of FormCityEditor)(Sub(ed)
                                              Click(ed.LabelClearTool)
                                              Drag(ed.PBoxMap, 5, 6, 5, 6)
-                                             Assert.Equal(TileType.EmptyLand, Tiles(ed)(5, 6))
+                                             cleared = Tiles(ed)(5, 6)
                                              message = AnswerMessageBox("OK")
                                              ed.ButtonCancel.PerformClick()
                                          End Sub)
             main.Slot1EditToolStripMenuItem.PerformClick()
+            Assert.Equal(TileType.EmptyLand, cleared)
             Assert.Equal("Current changes will not be applied. Proceed?", message())
             Assert.Same(kept, sd.Slot1City)
             Assert.Equal(TileType.Water_NoCoast_A, sd.Slot1City.Tiles(5, 6))

@@ -100,6 +100,7 @@ Public Class SaveDataTests
             Dim message = AnswerMessageBox("OK")
             main.OpenSaveDataToolStripMenuItem.PerformClick()
             Assert.StartsWith("Invalid SaveData format", message())
+            Assert.False(main.Slot1ToolStripMenuItem.Enabled)
             Assert.Empty(Application.OpenForms.OfType(Of FormPleaseWait))
         End Using
     End Sub

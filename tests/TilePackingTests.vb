@@ -6,13 +6,15 @@ Public Class TilePackingTests
     <Fact>
     Public Sub MapWithBuildingsLongRunsAndMixedTilesRoundTrips()
         Dim grid(119, 99) As TileType
-        ' A whole 3x3 building, one with a tile overwritten, and a corner tile with no building.
+        ' A whole 3x3 building, one with a tile overwritten, and corner tiles with no building, one
+        ' at the map's last tile.
         For i As Integer = 0 To 8
             grid(10 + i Mod 3, 10 + i \ 3) = CType(TileType.PoliceStation_TopLeft + i, TileType)
             grid(20 + i Mod 3, 10 + i \ 3) = CType(TileType.FireDepartment_TopLeft + i, TileType)
         Next
         grid(21, 11) = TileType.Water_NoCoast_A
         grid(30, 30) = TileType.PoliceStation_TopLeft
+        grid(119, 99) = TileType.FireDepartment_TopLeft
         ' A run of 40 equal tiles, then alternating tiles.
         For x As Integer = 40 To 79
             grid(x, 50) = TileType.Water_NoCoast_B
