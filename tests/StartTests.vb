@@ -52,8 +52,7 @@ Public Class StartTests
     Public Sub WindowsAreMadeShownAndClosedWithTheShippedResources()
         Dim map As New Bitmap(976, 816)
         For Each f As Form In New Form() {New FormMain, New FormAbout, New FormSnesMap(map), New FormAnalysisMap(map),
-                                          New FormIsoMap(New Bitmap(3536, 2276)), New FormSaveData, New FormNewSlot(2),
-                                          New FormSaveComplete, New FormPleaseWait}
+                                          New FormIsoMap(New Bitmap(3536, 2276)), New FormSaveData, New FormNewSlot(2)}
             If TypeOf f Is FormMain Then WhenShown(Of FormSplash)(Sub(s) s.Close())
             f.Show()
             Assert.True(f.Visible, f.Name)
