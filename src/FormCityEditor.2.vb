@@ -97,7 +97,7 @@ Partial Public Class FormCityEditor
         If SelectionSize.Width > 0 And SelectionSize.Height > 0 Then
             FloatingTL = SelectionTL
         Else
-            FloatingTL = PinToMap(New Point(CurCity.CameraTopLeft_X, CurCity.CameraTopLeft_Y), 1)
+            FloatingTL = PinToMap(New Point(CurCity.CameraTopLeft_X, CurCity.CameraTopLeft_Y), New Size(1, 1))
         End If
         Deselect()
     End Sub
@@ -147,9 +147,9 @@ Partial Public Class FormCityEditor
 
     Private Sub Nudge(ByVal dx As Integer, ByVal dy As Integer)
         If FloatingTiles IsNot Nothing Then
-            FloatingTL = PinToMap(New Point(FloatingTL.X + dx, FloatingTL.Y + dy), 1)
+            FloatingTL = PinToMap(New Point(FloatingTL.X + dx, FloatingTL.Y + dy), New Size(1, 1))
         ElseIf SelectionSize.Width > 0 And SelectionSize.Height > 0 Then
-            SelectionTL = New Point(Math.Min(Math.Max(SelectionTL.X + dx, 0), 120 - SelectionSize.Width), Math.Min(Math.Max(SelectionTL.Y + dy, 0), 100 - SelectionSize.Height))
+            SelectionTL = PinToMap(New Point(SelectionTL.X + dx, SelectionTL.Y + dy), SelectionSize)
         End If
         UpdateStatusBar()
         UpdateContextMenus()
@@ -157,24 +157,27 @@ Partial Public Class FormCityEditor
     End Sub
 
     ''' <summary>
-    ''' Keeps a block of side × side tiles with its corner at p inside the 120x100 map.
+    ''' Keeps a block of the given size with its corner at p inside the 120x100 map.
     ''' </summary>
-    Private Shared Function PinToMap(ByVal p As Point, ByVal side As Integer) As Point
-        Return New Point(Math.Min(Math.Max(p.X, 0), 120 - side), Math.Min(Math.Max(p.Y, 0), 100 - side))
+    Private Shared Function PinToMap(ByVal p As Point, ByVal size As Size) As Point
+        Return New Point(Math.Min(Math.Max(p.X, 0), 120 - size.Width), Math.Min(Math.Max(p.Y, 0), 100 - size.Height))
     End Function
 
     ''' <summary>
-    ''' The side of what one draw point writes: the whole palette when no single tile is chosen.
+    ''' The size of what one draw point writes: the whole palette when no single tile is chosen.
     ''' </summary>
-    Private ReadOnly Property StampSide() As Integer
+    Private ReadOnly Property StampSize() As Size
         Get
-            If CurTool <> ToolType.Clear And CurPalette.Length > 1 And PaletteTileIdx < 0 Then Return CInt(Math.Sqrt(CurPalette.Length))
-            Return 1
+            If CurTool <> ToolType.Clear And CurPalette.Length > 1 And PaletteTileIdx < 0 Then
+                Dim side As Integer = CInt(Math.Sqrt(CurPalette.Length))
+                Return New Size(side, side)
+            End If
+            Return New Size(1, 1)
         End Get
     End Property
 
     Private Sub AddDrawPoint(ByVal tile As Point)
-        Dim p As Point = PinToMap(tile, StampSide)
+        Dim p As Point = PinToMap(tile, StampSize)
         If Not DrawPoints.Contains(p) Then DrawPoints.Add(p)
     End Sub
 
@@ -184,9 +187,10 @@ Partial Public Class FormCityEditor
     Private Function GetLinePoints(ByVal p1 As Point, ByVal p2 As Point) As List(Of Point)
         Dim result As New List(Of Point)
         Dim steps As Integer = Math.Max(Math.Abs(p2.X - p1.X), Math.Abs(p2.Y - p1.Y))
+        Dim stamp As Size = StampSize
         For i As Integer = 0 To steps
             Dim t As Double = If(steps = 0, 0, i / steps)
-            Dim p As Point = PinToMap(New Point(CInt(Math.Round(p1.X + (p2.X - p1.X) * t)), CInt(Math.Round(p1.Y + (p2.Y - p1.Y) * t))), StampSide)
+            Dim p As Point = PinToMap(New Point(CInt(Math.Round(p1.X + (p2.X - p1.X) * t)), CInt(Math.Round(p1.Y + (p2.Y - p1.Y) * t))), stamp)
             If Not result.Contains(p) Then result.Add(p)
         Next
         Return result

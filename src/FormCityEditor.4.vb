@@ -278,7 +278,7 @@ Partial Public Class FormCityEditor
 					SelectionMoveOffset = New Point(tile.X - SelectionTL.X, tile.Y - SelectionTL.Y)
 				Else
 					Flag_IsDrawingSelection = True
-					SelectionAnchor = PinToMap(tile, 1)
+					SelectionAnchor = PinToMap(tile, New Size(1, 1))
 					SelectionEnd = SelectionAnchor
 					SelectionTL = SelectionAnchor
 					SelectionSize = New Size(1, 1)
@@ -288,7 +288,7 @@ Partial Public Class FormCityEditor
 				AddDrawPoint(tile)
 			Case ToolType.Line
 				Flag_IsDrawingLine = True
-				LineAnchor = PinToMap(tile, 1)
+				LineAnchor = PinToMap(tile, New Size(1, 1))
 				LineEnd = LineAnchor
 				DrawPoints = GetLinePoints(LineAnchor, LineEnd)
 			Case ToolType.Clear
@@ -304,18 +304,18 @@ Partial Public Class FormCityEditor
 		CursorLoc = tile
 		If tile <> New Point(-10, -10) Then
 			If Flag_IsMovingFloater Then
-				FloatingTL = PinToMap(New Point(tile.X - FloatingMoveOffset.X, tile.Y - FloatingMoveOffset.Y), 1)
+				FloatingTL = PinToMap(New Point(tile.X - FloatingMoveOffset.X, tile.Y - FloatingMoveOffset.Y), New Size(1, 1))
 			ElseIf Flag_IsMovingSelection Then
-				SelectionTL = New Point(Math.Min(Math.Max(tile.X - SelectionMoveOffset.X, 0), 120 - SelectionSize.Width), Math.Min(Math.Max(tile.Y - SelectionMoveOffset.Y, 0), 100 - SelectionSize.Height))
+				SelectionTL = PinToMap(New Point(tile.X - SelectionMoveOffset.X, tile.Y - SelectionMoveOffset.Y), SelectionSize)
 			ElseIf Flag_IsDrawingSelection Then
-				SelectionEnd = PinToMap(tile, 1)
+				SelectionEnd = PinToMap(tile, New Size(1, 1))
 				Dim rect As Rectangle = GetRect(SelectionAnchor, SelectionEnd)
 				SelectionTL = rect.Location
 				SelectionSize = rect.Size
 			ElseIf Flag_IsDrawingPencil Or Flag_IsDrawingEraser Then
 				AddDrawPoint(tile)
 			ElseIf Flag_IsDrawingLine Then
-				LineEnd = PinToMap(tile, 1)
+				LineEnd = PinToMap(tile, New Size(1, 1))
 				DrawPoints = GetLinePoints(LineAnchor, LineEnd)
 			End If
 		End If

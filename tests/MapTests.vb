@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
@@ -23,7 +22,7 @@ Public Class MapTests
 
     <Fact>
     Public Sub MapWindowsShowTheFullMapAndSaveItAsPng()
-        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
+        Dim file As String = TempPath(".png")
         Dim sd As SaveData = Nothing
         Using main As FormMain = NewSaveData(sd)
             NewSlot(main, 2, "MAPPED")

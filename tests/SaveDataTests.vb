@@ -1,13 +1,7 @@
-Imports System.IO
-
 ''' <summary>
 ''' Open, Save, Save As, Close and Exit, and the save data properties.
 ''' </summary>
 Public Class SaveDataTests
-
-    Private Shared Function TempPath(ext As String) As String
-        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ext)
-    End Function
 
     Private Shared Function SaveWithBothSlots() As SaveData
         Dim sd As New SaveData

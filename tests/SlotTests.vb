@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' Slot #1/#2: New, Copy/Paste, Import/Export, Deactivate/Reactivate/Delete and the slot
 ''' previews' right-click menus.
@@ -78,7 +76,7 @@ Public Class SlotTests
 
     <Fact>
     Public Sub ExportedSlotImportsIntoTheOtherSlot()
-        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".sc")
+        Dim file As String = TempPath(".sc")
         Dim sd As SaveData = Nothing
         Using main As FormMain = NewSaveData(sd)
             NewSlot(main, 1, "EXPORTED", 5)
@@ -102,7 +100,7 @@ Public Class SlotTests
         Assert.ThrowsAny(Of Exception)(Sub() DecompressGZip(New Byte() {&HFF, &HFF, &HFF, &HFF, 1, 2, 3}))
         Assert.Throws(Of ArgumentOutOfRangeException)(Sub() City.FromBytes(DecompressGZip(CompressGZip(New Byte(99) {}))))
 
-        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".sc")
+        Dim file As String = TempPath(".sc")
         IO.File.WriteAllBytes(file, CompressGZip(New Byte(99) {}))
         Dim sd As SaveData = Nothing
         Using main As FormMain = NewSaveData(sd)

@@ -131,6 +131,13 @@ Friend Module UI
     End Function
 
     ''' <summary>
+    ''' A new file name in the temporary folder, with the given extension.
+    ''' </summary>
+    Function TempPath(ext As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ext)
+    End Function
+
+    ''' <summary>
     ''' Lets queued messages and timers run for the given time.
     ''' </summary>
     Sub Pump(milliseconds As Integer)
