@@ -287,8 +287,10 @@ Partial Public Class FormCityEditor
             PBoxMap.BackgroundImage = CType(IIf(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles).Clone, Components.GetSnesMapImage(CurCity.Tiles).Clone), Drawing.Image)
             PBoxMap.Refresh()
             ' Disposed rather than closed: on Mono, a Close sent while this modal editor is the
-            ' active form is ignored.
+            ' active form is ignored. Mono then leaves the keyboard with the disposed form, so the
+            ' editor takes it back.
             FPW.Dispose()
+            Me.Focus()
             Me.ResumeLayout()
 
             'Check tile length

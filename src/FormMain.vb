@@ -698,6 +698,7 @@ Public Class FormMain
 
             'Delete slot
             CurSaveData.Delete(1)
+            CType(MdiChildren(0), FormSaveData).Flag_HasUnsavedChanges = True
 
             'Update interface
             UpdateControls()
@@ -1057,6 +1058,7 @@ Public Class FormMain
 
             'Delete slot
             CurSaveData.Delete(2)
+            CType(MdiChildren(0), FormSaveData).Flag_HasUnsavedChanges = True
 
             'Update interface
             UpdateControls()

@@ -127,8 +127,10 @@ Public Class SlotTests
             main.Slot1ReactivateToolStripMenuItem.PerformClick()
             Assert.True(SaveData.FromBytes(sd.ToBytes).SaveFile1Present)
 
+            Child(main).Flag_HasUnsavedChanges = False
             AnswerMessageBox("OK")
             main.Slot1DeleteToolStripMenuItem.PerformClick()
+            Assert.True(Child(main).Flag_HasUnsavedChanges)
             saved = SaveData.FromBytes(sd.ToBytes)
             Assert.False(saved.SaveFile1Present)
             Assert.True(saved.Slot1City = City.Empty)
