@@ -11,7 +11,7 @@ Partial Public Class Components
 
         If cName = "" Then Return My.Resources.noPreview
 
-        Dim f As New System.Drawing.Font("Microsoft Sans Serif", 12, FontStyle.Bold)
+        Using f As New System.Drawing.Font("Microsoft Sans Serif", 12, FontStyle.Bold)
 
         Using snesImg As Drawing.Bitmap = GetSnesMapImage(tileGrid)
             Using giffyPic As New Drawing.Bitmap(240, 200)
@@ -22,7 +22,9 @@ Partial Public Class Components
                     pic.TextRenderingHint = TextRenderingHint.AntiAliasGridFit
 
                     ' Crops 960x800 from 8 px in and scales it to 240x200, a quarter of each side.
-                    pic.DrawImage(snesImg.Clone(New Rectangle(8, 8, 960, 800), Drawing.Imaging.PixelFormat.Format32bppArgb), 0, 0, 240, 200)
+                    Using cropped As Drawing.Bitmap = snesImg.Clone(New Rectangle(8, 8, 960, 800), Drawing.Imaging.PixelFormat.Format32bppArgb)
+                        pic.DrawImage(cropped, 0, 0, 240, 200)
+                    End Using
 
                     ' The black copy is drawn first, 2 px lower-right, so it reads as a shadow.
                     pic.DrawString(cName, f, Brushes.Black, 8, 8)
@@ -35,6 +37,7 @@ Partial Public Class Components
                     Return DirectCast(giffyPic.Clone, Bitmap)
                 End Using
             End Using
+        End Using
         End Using
     End Function
 #End Region
