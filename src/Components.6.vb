@@ -11,13 +11,17 @@ Partial Public Class Components
 				_graphics.PixelOffsetMode = PixelOffsetMode.HighQuality
 
 				'background
-				_graphics.FillRectangle(New SolidBrush(Color.FromArgb(255, 192, 192, 192)), 8, 8, 960, 800)
+				Using backgroundBrush As New SolidBrush(Color.FromArgb(255, 192, 192, 192))
+					_graphics.FillRectangle(backgroundBrush, 8, 8, 960, 800)
+				End Using
 
 				For y As Integer = 0 To 99
 
 					For x As Integer = 0 To 119
 
-						_graphics.DrawImage(GetAnalysisTileImage(tileGrid(x, y)), (x + 1) * 8, (y + 1) * 8, 8, 8)
+						Using tileImage As Bitmap = GetAnalysisTileImage(tileGrid(x, y))
+							_graphics.DrawImage(tileImage, (x + 1) * 8, (y + 1) * 8, 8, 8)
+						End Using
 
 					Next
 
