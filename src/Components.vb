@@ -312,8 +312,9 @@ Partial Public Class Components
                     End If
                     Continue For
                 Else
-                    ' Math.Max keeps a run from ever being written with quantity 0.
-                    tempData.Add(New TileInfo(prevTile, Math.Max(1, count)))
+                    ' count is 0 only when a packed corner at (0,0) differs from the raw tile in prevTile;
+                    ' no run is written then.
+                    If count > 0 Then tempData.Add(New TileInfo(prevTile, Math.Max(1, count)))
                     prevTile = btile
                     count = 1
                 End If

@@ -6,9 +6,10 @@ Public Class TilePackingTests
     <Fact>
     Public Sub MapWithBuildingsLongRunsAndMixedTilesRoundTrips()
         Dim grid(119, 99) As TileType
-        ' A whole 3x3 building, one with a tile overwritten, and corner tiles with no building, one
-        ' at the map's last tile.
+        ' Whole 3x3 buildings, one in the map's first corner, one with a tile overwritten, and corner
+        ' tiles with no building, one at the map's last tile.
         For i As Integer = 0 To 8
+            grid(i Mod 3, i \ 3) = CType(TileType.PoliceStation_TopLeft + i, TileType)
             grid(10 + i Mod 3, 10 + i \ 3) = CType(TileType.PoliceStation_TopLeft + i, TileType)
             grid(20 + i Mod 3, 10 + i \ 3) = CType(TileType.FireDepartment_TopLeft + i, TileType)
         Next
