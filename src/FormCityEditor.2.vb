@@ -268,8 +268,8 @@ Partial Public Class FormCityEditor
         CopyToolStripMenuItem.Enabled = SelectionSize.Width > 0 And SelectionSize.Height > 0
         PasteToolStripMenuItem.Enabled = FormSaveData.ClipboardTiles IsNot Nothing
         ClearToolStripMenuItem.Enabled = SelectionSize.Width > 0 And SelectionSize.Height > 0
-        ' Select All is enabled only while both sides are below the full 120 by 100 map.
-        SelectAllToolStripMenuItem.Enabled = SelectionSize.Width < 120 And SelectionSize.Height < 100
+        ' Select All is enabled while either side is below the full 120 by 100 map.
+        SelectAllToolStripMenuItem.Enabled = SelectionSize.Width < 120 Or SelectionSize.Height < 100
         DeselectToolStripMenuItem.Enabled = SelectionSize.Width > 0 And SelectionSize.Height > 0
     End Sub
 
@@ -284,7 +284,9 @@ Partial Public Class FormCityEditor
             ' Lets the wait form paint before the map image is built.
             Application.DoEvents()
             'Map
-            PBoxMap.BackgroundImage = CType(IIf(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles).Clone, Components.GetSnesMapImage(CurCity.Tiles).Clone), Drawing.Image)
+            Dim OldImage As Drawing.Image = PBoxMap.BackgroundImage
+            PBoxMap.BackgroundImage = If(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles), Components.GetSnesMapImage(CurCity.Tiles))
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             PBoxMap.Refresh()
             ' Disposed rather than closed: on Mono, a Close sent while this modal editor is the
             ' active form is ignored. Mono then leaves the keyboard with the disposed form, so the
@@ -303,7 +305,9 @@ Partial Public Class FormCityEditor
             End If
         Else
             'Map
-            PBoxMap.BackgroundImage = CType(IIf(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles).Clone, Components.GetSnesMapImage(CurCity.Tiles).Clone), Drawing.Image)
+            Dim OldImage As Drawing.Image = PBoxMap.BackgroundImage
+            PBoxMap.BackgroundImage = If(ViewModeAnalysis, Components.GetAnalysisMapImage(CurCity.Tiles), Components.GetSnesMapImage(CurCity.Tiles))
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             PBoxMap.Refresh()
         End If
     End Sub

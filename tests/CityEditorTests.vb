@@ -97,6 +97,9 @@ Public Class CityEditorTests
             Key(ed, Keys.Control Or Keys.D)
             Assert.Equal("(No selection)", ed.SelectionToolStripStatusLabel.Text)
             Assert.False(ed.CutToolStripMenuItem.Enabled)
+            Drag(ed.PBoxMap, 0, 20, 119, 29)
+            Assert.Equal("(0, 20) 120×10", ed.SelectionToolStripStatusLabel.Text)
+            Assert.True(ed.SelectAllToolStripMenuItem.Enabled)
         End Using
     End Sub
 
