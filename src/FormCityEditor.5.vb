@@ -28,6 +28,7 @@ Partial Public Class FormCityEditor
         ' Clone gives the editor its own array, so later changes to the dialog's array do not
         ' reach CurPalette.
         Me.CurPalette = Parent.PaletteTiles.Clone
+        Parent.Dispose()
         ' Each building pick resets PaletteTileIdx to -1 and sets its own PaletteTypeIdx (11 to
         ' 15).
         Me.PaletteTileIdx = -1
