@@ -37,7 +37,11 @@ Public Class FormNewSlot
 
 		' Assigning Text raises TextChanged again; the filtered text passes through unchanged, so
 		' this runs only one extra time.
-		Me.TextBoxName.Text = newtext
+		Dim caret As Integer = Me.TextBoxName.SelectionStart - (Me.TextBoxName.TextLength - newtext.Length)
+		If newtext <> Me.TextBoxName.Text Then
+			Me.TextBoxName.Text = newtext
+			Me.TextBoxName.SelectionStart = Math.Max(0, caret)
+		End If
 		Me.SelName = newtext
 		' An empty name disables OK, so Enter cannot accept the dialog either.
 		Me.ButtonOK.Enabled = (Me.TextBoxName.TextLength > 0)

@@ -9,16 +9,22 @@ Public Class SlotTests
         Dim sd As SaveData = Nothing
         Using main As FormMain = NewSaveData(sd)
             Dim okWithoutName As Boolean = True
+            Dim caret As Integer = -1
             WhenShown(Of FormNewSlot)(Sub(f)
                                           f.TextBoxName.Text = ""
                                           okWithoutName = f.ButtonOK.Enabled
                                           f.TextBoxName.Text = "A\B-C,1!"
+                                          ' A refused character typed mid-name leaves the caret where it was.
+                                          f.TextBoxName.SelectionStart = 3
+                                          f.TextBoxName.SelectedText = "!"
+                                          caret = f.TextBoxName.SelectionStart
                                           f.ComboBoxStartingMap.SelectedIndex = 3
                                           f.ButtonOK.PerformClick()
                                       End Sub)
             main.Slot2NewToolStripMenuItem.PerformClick()
 
             Assert.False(okWithoutName)
+            Assert.Equal(3, caret)
             Assert.True(sd.SaveFile2Present)
             Assert.Equal("AB-C,1", sd.Slot2City.Name)
             Assert.Equal(CityMode.Scenario, sd.Slot2City.Mode)
