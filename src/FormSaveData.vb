@@ -78,7 +78,7 @@ Public Class FormSaveData
                 ' If ProcessSave returns False, the close is cancelled so the unsaved data stays
                 ' open.
                 If FormMain.ProcessSave() Then
-                    Flag_HasUnsavedChanges = True
+                    Flag_HasUnsavedChanges = False
                 Else
                     e.Cancel = True
                 End If
