@@ -23,7 +23,9 @@ Partial Public Class Components
                         ' Tiles are drawn 16x16 at 8-pixel steps, so each overlaps its neighbours
                         ' and later tiles to the right and below cover earlier ones. The last
                         ' column starts at 952 and ends at 968, inside the 976 width.
-                        svGraphics.DrawImage(GetSnesTileImage(tileGrid(xPos, yPos)), xPos * 8, yPos * 8, 16, 16)
+                        Using tileImage As Bitmap = GetSnesTileImage(tileGrid(xPos, yPos))
+                            svGraphics.DrawImage(tileImage, xPos * 8, yPos * 8, 16, 16)
+                        End Using
                     Next
                 Next
                 ' The Using block disposes bitmapOut, so a clone is returned instead, and the
