@@ -1225,15 +1225,15 @@ Public Class City
         Dim bExposEarned As Byte = CByte(bytes(73) * 256US + bytes(72))
         ' Only a stored value of exactly 1 reads as True, which is the value ToBytes writes for an
         ' earned view menu.
-        Dim bDundHaveOne As Boolean = bytes(75) * 256US + bytes(74) = 1
+        Dim bViewMenuEarned As Boolean = bytes(75) * 256US + bytes(74) = 1
         ' ToBytes writes this count as FountainsEarned × 256, which puts it in byte 77 with byte
         ' 76 zero, so the smaller of the two byte orders recovers it. Example: 3 fountains stored
         ' as 00 03 read as 768 one way and 3 the other, giving 3. If both orders exceed 255, the
         ' narrowing to Byte throws OverflowException.
-        Dim bDundHaveOne2 As Byte = Math.Min(bytes(77) * 256US + bytes(76), bytes(76) * 256US + bytes(77))
+        Dim bFountainsEarned As Byte = Math.Min(bytes(77) * 256US + bytes(76), bytes(76) * 256US + bytes(77))
         ' This word at offset 78 is what becomes LoanYearsRemaining. ToBytes writes
         ' LoanYearsRemaining at the same offset.
-        Dim postalCode As UShort = bytes(79) * 256US + bytes(78)
+        Dim nLoanYearsRemaining As UShort = bytes(79) * 256US + bytes(78)
         Dim enuPresentSlot1 As Components.PresentType = bytes(80)
         Dim enuPresentSlot2 As Components.PresentType = bytes(81)
         Dim enuPresentSlot3 As Components.PresentType = bytes(82)
@@ -1244,16 +1244,16 @@ Public Class City
         Dim rCameraTopLeft_X As Short = BitConverter.ToInt16(New Byte() {bytes(86), bytes(87)}, 0)
         Dim rCameraTopLeft_Y As Short = BitConverter.ToInt16(New Byte() {bytes(88), bytes(89)}, 0)
         Dim enuHighestCityClass As Components.CityClassType = bytes(91) * 256US + bytes(90)
-        Dim byte1 As Components.CityMode = bytes(93) * 256US + bytes(92)
+        Dim enuMode As Components.CityMode = bytes(93) * 256US + bytes(92)
         ' Read as signed so Leaving (-4) survives the round trip through ToBytes, which writes it
         ' with GetBytesFromShort.
         Dim bBowserStatus As Components.BowserStatusType = BitConverter.ToInt16(New Byte() {bytes(94), bytes(95)}, 0)
         Dim nEventCountdown As UInteger = bytes(101) * 16777216UL + bytes(100) * 65536UL + bytes(99) * 256UL + bytes(98)
         ' Byte 102 is the name length, and the 8 name bytes follow at 103 to 110. Byte 111 is
         ' skipped, and the map number sits at 112 to 115.
-        Dim byte2 As UShort = bytes(102)
+        Dim nNameLength As UShort = bytes(102)
         Array.Copy(bytes, 103, nameBytes, 0, 8)
-        Dim cityName As String = Components.GetNameFromBytes(nameBytes, byte2)
+        Dim cityName As String = Components.GetNameFromBytes(nameBytes, nNameLength)
         Dim nMapNum As UInteger = bytes(115) * 16777216UL + bytes(114) * 65536UL + bytes(113) * 256UL + bytes(112)
 
         'set up history arrays
@@ -1304,7 +1304,7 @@ Public Class City
         result = New City
         With result
             ._Name = cityName
-            ._Mode = byte1
+            ._Mode = enuMode
             ._ScenarioID = enuScenarioID
             ._MapNumber = nMapNum
             ._Difficulty = enuDifficulty
@@ -1326,7 +1326,7 @@ Public Class City
             ._CityScore = CityScore
             ._AssessedValMult = assessedValue
             ._Population = nPopulation
-            ._LoanYearsRemaining = postalCode
+            ._LoanYearsRemaining = nLoanYearsRemaining
             ._PresentSlot1 = enuPresentSlot1
             ._PresentSlot2 = enuPresentSlot2
             ._PresentSlot3 = enuPresentSlot3
@@ -1379,8 +1379,8 @@ Public Class City
             ._WindmillsEarned = bWindmillsEarned
             ._MarioStatuesEarned = bMarioStatuesEarned
             ._ExposEarned = bExposEarned
-            ._ViewMenuEarned = bDundHaveOne
-            ._FountainsEarned = bDundHaveOne2
+            ._ViewMenuEarned = bViewMenuEarned
+            ._FountainsEarned = bFountainsEarned
 
             'unpack tile data
             ._Tiles = CType(Components.UnpackTileData(lstTileData).Clone, Components.TileType(,))
