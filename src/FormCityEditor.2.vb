@@ -238,10 +238,10 @@ Partial Public Class FormCityEditor
                     If CurPalette.Length > 1 And PaletteTileIdx < 0 Then
                         ' The palette is read as a square, row by row: 9 tiles give a 3 by 3
                         ' block, and row 1, column 2 takes CurPalette(5).
-                        Dim dim1 As Integer = CInt(Math.Sqrt(CurPalette.Length))
-                        For j As Integer = 0 To dim1 - 1
-                            For k As Integer = 0 To dim1 - 1
-                                CurCity.Tiles(DrawPoints(i).X + k, DrawPoints(i).Y + j) = CurPalette((j * dim1) + k)
+                        Dim side As Integer = CInt(Math.Sqrt(CurPalette.Length))
+                        For j As Integer = 0 To side - 1
+                            For k As Integer = 0 To side - 1
+                                CurCity.Tiles(DrawPoints(i).X + k, DrawPoints(i).Y + j) = CurPalette((j * side) + k)
                             Next
                         Next
                     Else

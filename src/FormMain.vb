@@ -298,14 +298,14 @@ Public Class FormMain
 
             'Saving...
             Me.SuspendLayout()
-            Dim timer As New FormSaveComplete
+            Dim notice As New FormSaveComplete
             ' The notice is placed relative to both the main window and the child form, so it
             ' lands over the child wherever it sits.
-            timer.Location = Me.Location + MdiChildren(0).Location + New Point(87, 202)
-            timer.Show()
+            notice.Location = Me.Location + MdiChildren(0).Location + New Point(87, 202)
+            notice.Show()
             ' DoEvents lets the notice paint before StartClose begins its close.
             Windows.Forms.Application.DoEvents()
-            timer.StartClose()
+            notice.StartClose()
             My.Computer.Audio.Play(My.Resources.sav, AudioPlayMode.Background)
             Me.ResumeLayout()
         End If
@@ -337,11 +337,11 @@ Public Class FormMain
 
             'Done
             Me.SuspendLayout()
-            Dim timer As New FormSaveComplete
-            timer.Location = Me.Location + MdiChildren(0).Location + New Point(87, 202)
-            timer.Show()
+            Dim notice As New FormSaveComplete
+            notice.Location = Me.Location + MdiChildren(0).Location + New Point(87, 202)
+            notice.Show()
             Windows.Forms.Application.DoEvents()
-            timer.StartClose()
+            notice.StartClose()
             My.Computer.Audio.Play(My.Resources.sav, AudioPlayMode.Background)
             Me.ResumeLayout()
             CurFilePath = FileDig.FileName
