@@ -19,16 +19,16 @@ Partial Public Class FormCityEditor
 
     Private Sub LabelStadium_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelStadium.Click
         My.Computer.Audio.Play(My.Resources.sPick, AudioPlayMode.Background)
-        Dim Parent As FormPaletteStadium
+        Dim tpform As FormPaletteStadium
         ' The dialog opens at this point, offset from the toolbox panel inside the editor.
         Dim LoadLocation As Point = Me.Location + PanelRight.Location + PanelToolBox.Location + New Point(133, 286)
-        Parent = New FormPaletteStadium(LoadLocation)
+        tpform = New FormPaletteStadium(LoadLocation)
         ' ShowDialog blocks, so PaletteTiles is read only after the stadium dialog closes.
-        Parent.ShowDialog()
+        tpform.ShowDialog()
         ' Clone gives the editor its own array, so later changes to the dialog's array do not
         ' reach CurPalette.
-        Me.CurPalette = Parent.PaletteTiles.Clone
-        Parent.Dispose()
+        Me.CurPalette = tpform.PaletteTiles.Clone
+        tpform.Dispose()
         ' Each building pick resets PaletteTileIdx to -1 and sets its own PaletteTypeIdx (11 to
         ' 15).
         Me.PaletteTileIdx = -1
