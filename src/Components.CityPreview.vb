@@ -11,9 +11,7 @@ Partial Public Class Components
 
         If cName = "" Then Return My.Resources.noPreview
 
-        Using f As New System.Drawing.Font("Microsoft Sans Serif", 12, FontStyle.Bold)
-
-        Using snesImg As Drawing.Bitmap = GetSnesMapImage(tileGrid)
+        Using f As New System.Drawing.Font("Microsoft Sans Serif", 12, FontStyle.Bold), snesImg As Drawing.Bitmap = GetSnesMapImage(tileGrid)
             Using giffyPic As New Drawing.Bitmap(240, 200)
                 Using pic As Drawing.Graphics = Graphics.FromImage(giffyPic)
                     pic.PixelOffsetMode = Drawing2D.PixelOffsetMode.HighQuality
@@ -37,7 +35,6 @@ Partial Public Class Components
                     Return DirectCast(giffyPic.Clone, Bitmap)
                 End Using
             End Using
-        End Using
         End Using
     End Function
 #End Region
