@@ -314,7 +314,7 @@ Partial Public Class Components
                 Else
                     ' count is 0 only when a packed corner at (0,0) differs from the raw tile in prevTile;
                     ' no run is written then.
-                    If count > 0 Then tempData.Add(New TileInfo(prevTile, Math.Max(1, count)))
+                    If count > 0 Then tempData.Add(New TileInfo(prevTile, count))
                     prevTile = btile
                     count = 1
                 End If
